@@ -9,7 +9,9 @@ Public Class cFukidashiData
 
                 _fukidashidt = New DataTable
 
-                Using parser As FileIO.TextFieldParser = New FileIO.TextFieldParser(mMainFormLoad.strRoot & mMainFormLoad.myFileName, System.Text.Encoding.GetEncoding("SHIFT_JIS"))
+                ' FileOpen writes the file in the system's ANSI code page on Windows and in UTF-8
+                ' under Mono; it is read back in the same encoding.
+                Using parser As FileIO.TextFieldParser = New FileIO.TextFieldParser(mMainFormLoad.strRoot & mMainFormLoad.myFileName, If(Type.GetType("Mono.Runtime") Is Nothing, System.Text.Encoding.Default, System.Text.Encoding.UTF8))
                     ' CSVをDataTableに読み込む
                     Dim line As DataRow
                     _fukidashidt.Columns.Add("たてまえ", Type.GetType("System.String"))

@@ -80,11 +80,11 @@ Public Class fMainForm
         'ポップアップ
         DataGridView1.DataSource = Nothing
         DataGridView1.DataSource = cFukidashiData.DataSouce
-        ' fCNT is also read by btDelete_Click.
-        fCNT = cFukidashiData.DataSouce.Rows.Count
         wWW = New System.Random(Now.Millisecond)
         ' Next(n) returns 0 to n-1, so five rows give an index from 0 to 4.
-        cnt = wWW.Next(fCNT)
+        cnt = wWW.Next(cFukidashiData.DataSouce.Rows.Count)
+        ' fCNT, the row shown, is also read by btDelete_Click.
+        fCNT = cnt
         '空欄の場合を考慮しない
         txtTatemae2.Text = Mid(DataGridView1("たてまえ", cnt).Value, 1, 50)
         If Not IsNothing(DataGridView1("たてまえ", cnt).Value) Then
@@ -122,6 +122,7 @@ Public Class fMainForm
             newrow.Item("たてまえ") = Mid(wTATE, 1, 50)
             newrow.Item("本音") = Mid(wHONE, 1, 50)
             dt.Rows.Add(newrow)
+            fCNT = dt.Rows.Count - 1
             ' The file is rewritten right after each add.
             cFukidashiData.Write()
         Catch ex As Exception
@@ -136,12 +137,12 @@ Public Class fMainForm
         End Try
     End Sub
 
-    Private Sub txtTatemae_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTatemae2.KeyPress
+    Private Sub txtTatemae_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtTatemae.KeyPress
         ' Comma and Enter become spaces. A comma would split the line in the data file.
         If CStr(e.KeyChar) = "," Or CStr(e.KeyChar) = vbCr Then e.KeyChar = " "
     End Sub
 
-    Private Sub txtHonne_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtHonne2.KeyPress
+    Private Sub txtHonne_KeyPress(ByVal sender As Object, ByVal e As System.Windows.Forms.KeyPressEventArgs) Handles txtHonne.KeyPress
         If CStr(e.KeyChar) = "," Or CStr(e.KeyChar) = vbCr Then e.KeyChar = " "
     End Sub
 
@@ -188,7 +189,7 @@ Public Class fMainForm
     Private Sub btDelete_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btDelete.Click
         Dim dt As System.Data.DataTable
         dt = DirectCast(DataGridView1.DataSource, System.Data.DataTable)
-        dt.Rows.RemoveAt(fCNT - 1)
+        dt.Rows.RemoveAt(fCNT)
         DataGridView1.DataSource = cFukidashiData.DataSouce
         cFukidashiData.Write()
         btDelete.Enabled = False
