@@ -1,5 +1,3 @@
-Imports System.Reflection
-
 ''' <summary>
 ''' Opens fMainForm on a data folder of its own, as the program does at start, and does what a
 ''' user does to it: clicks, keys, and the OK of a message box.

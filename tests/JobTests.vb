@@ -6,7 +6,6 @@ Public Class RandomTests
         For i As Integer = 1 To 5
             form.btNext.PerformClick()
             Assert.Contains(form.txtTatemae2.Text & "," & form.txtHonne2.Text, pairs)
-            Threading.Thread.Sleep(20)
         Next
         ' Under Mono a sound that fails to load on a worker thread ends the process by now.
         Threading.Thread.Sleep(500)
@@ -42,7 +41,7 @@ Public Class OboeTests
     End Sub
 
     <Fact>
-    Public Sub ABlankPhraseIsRefusedWithItsMessage()
+    Public Sub ARefusedPairWritesNothing()
         Dim form = OpenForm("あさ,ねむい")
         For Each typed In {({"", "x", "ふきだしちゃんのたてまえが入力されていません！"}),
                            ({"   ", "x", "ふきだしちゃんのたてまえが入力されていません！"}),
@@ -51,14 +50,7 @@ Public Class OboeTests
             form.txtHonne.Text = typed(1)
             Assert.Equal({typed(2)}, MessagesOf(AddressOf form.btOboe.PerformClick))
         Next
-        Assert.Equal({"あさ,ねむい"}, StoredLines())
-        Assert.Equal({"あさ,ねむい"}, StoredRows())
-        form.Hide()
-    End Sub
-
-    <Fact>
-    Public Sub AStoredTatemaeIsNotAddedTwice()
-        Dim form = OpenForm("あさ,ねむい")
+        ' A たてまえ already stored is not added a second time.
         form.txtTatemae.Text = "あさ"
         form.txtHonne.Text = "げんき"
         Assert.Single(MessagesOf(AddressOf form.btOboe.PerformClick))
