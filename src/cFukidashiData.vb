@@ -3,8 +3,7 @@ Public Class cFukidashiData
 
     Public Shared ReadOnly Property DataSouce() As DataTable
         Get
-            ' The file is read only once; later calls return this cached table, even a partly
-            ' loaded one.
+            ' The file is read only once; later calls return this cached table.
             If _fukidashidt Is Nothing Then
 
                 _fukidashidt = New DataTable
@@ -15,8 +14,8 @@ Public Class cFukidashiData
                     ' CSVをDataTableに読み込む
                     Dim line As DataRow
                     _fukidashidt.Columns.Add("たてまえ", Type.GetType("System.String"))
-                    ' Unique makes Rows.Add throw on a repeated statement; the catch then stops
-                    ' loading, leaving only the rows read before it.
+                    ' Unique makes Rows.Add throw on a repeated statement; the catch then skips
+                    ' that line and loading goes on.
                     _fukidashidt.Columns("たてまえ").Unique = True
                     _fukidashidt.Columns.Add("本音", Type.GetType("System.String"))
                     parser.TextFieldType = FileIO.FieldType.Delimited
@@ -24,17 +23,17 @@ Public Class cFukidashiData
                     ' fields.
                     parser.HasFieldsEnclosedInQuotes = False
                     parser.SetDelimiters(",")
-                    Try
-                        While Not parser.EndOfData
+                    While Not parser.EndOfData
+                        Try
                             line = _fukidashidt.NewRow()
-                            ' A line with more than two fields throws here, and that also ends
-                            ' loading.
+                            ' A line with more than two fields throws here, and that line is
+                            ' skipped too.
                             line.ItemArray = parser.ReadFields
                             _fukidashidt.Rows.Add(line)
-                        End While
-                    Catch ex As Exception
-                        MsgBox("データファイルが無効です。Fu.dat を削除してください。")
-                    End Try
+                        Catch ex As Exception
+                            MsgBox("データファイルが無効です。Fu.dat を削除してください。")
+                        End Try
+                    End While
                 End Using
             End If
             Return _fukidashidt

@@ -67,7 +67,7 @@ Public Class fMainForm
     Private Sub btNext_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btNext.Click
         ' Any failure to play the sound is ignored so the phrase still appears.
         Try
-            My.Computer.Audio.Play(Mid(Environment.SystemDirectory, 1, 9) & "media\chimes.wav")
+            My.Computer.Audio.Play(IO.Path.GetDirectoryName(Environment.SystemDirectory) & "\media\chimes.wav")
         Catch ex As Exception
 
         End Try
@@ -101,8 +101,9 @@ Public Class fMainForm
     Private Sub btOboe_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles btOboe.Click
         Dim dt As System.Data.DataTable
         'データが空欄だと、mainform_loadでエラーになるので空欄にならない
-        wTATE = Mid(txtTatemae.Text, 1, 50)
-        wHONE = Mid(txtHonne.Text, 1, 50)
+        ' A pasted comma becomes a space too, as a typed one does, so that the line stays whole.
+        wTATE = Mid(txtTatemae.Text.Replace(",", " "), 1, 50)
+        wHONE = Mid(txtHonne.Text.Replace(",", " "), 1, 50)
         ' A blank or spaces-only phrase is rejected before anything is saved.
         If Len(wTATE.Trim) < 1 Then
             MsgBox("ふきだしちゃんのたてまえが入力されていません！", MsgBoxStyle.Critical, "入力してね！")
@@ -131,7 +132,7 @@ Public Class fMainForm
         txtTatemae2.Text = Mid(wTATE, 1, 50)
         txtHonne2.Text = Mid(wHONE, 1, 50)
         Try
-            My.Computer.Audio.Play(Mid(Environment.SystemDirectory, 1, 9) & "media\ir_end.wav")
+            My.Computer.Audio.Play(IO.Path.GetDirectoryName(Environment.SystemDirectory) & "\media\ir_end.wav")
         Catch ex As Exception
 
         End Try

@@ -29,14 +29,15 @@ Public Class OboeTests
     End Sub
 
     <Fact>
-    Public Sub ATypedPairIsStoredAndShown()
+    Public Sub ATypedOrPastedPairIsStoredAndShown()
         Dim form = OpenForm("あさ,ねむい")
-        form.txtTatemae.Text = "ひる"
-        form.txtHonne.Text = "はらへった"
+        ' Pasted, so the commas never passed the key filter.
+        form.txtTatemae.Text = "ひる,ごはん"
+        form.txtHonne.Text = "はら,へった"
         form.btOboe.PerformClick()
-        Assert.Equal({"あさ,ねむい", "ひる,はらへったケッ！"}, StoredLines())
-        Assert.Equal("ひる", form.txtTatemae2.Text)
-        Assert.Equal("はらへったケッ！", form.txtHonne2.Text)
+        Assert.Equal({"あさ,ねむい", "ひる ごはん,はら へったケッ！"}, StoredLines())
+        Assert.Equal("ひる ごはん", form.txtTatemae2.Text)
+        Assert.Equal("はら へったケッ！", form.txtHonne2.Text)
         form.Hide()
     End Sub
 

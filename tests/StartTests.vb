@@ -23,11 +23,11 @@ Public Class StartTests
     End Sub
 
     <Fact>
-    Public Sub AnInvalidLineEndsLoadingWithAMessage()
+    Public Sub InvalidLinesAreSkippedWithAMessage()
         Dim form As fMainForm = Nothing
-        Dim messages = MessagesOf(Sub() form = OpenForm("あさ,ねむい", "ab,cd,xy", "よる,ねたい"))
-        Assert.Equal({"データファイルが無効です。Fu.dat を削除してください。"}, messages)
-        Assert.Equal({"あさ,ねむい"}, StoredRows())
+        Dim messages = MessagesOf(Sub() form = OpenForm("あさ,ねむい", "ab,cd,xy", "あさ,げんき", "よる,ねたい"))
+        Assert.Equal({"データファイルが無効です。Fu.dat を削除してください。", "データファイルが無効です。Fu.dat を削除してください。"}, messages)
+        Assert.Equal({"あさ,ねむい", "よる,ねたい"}, StoredRows())
         form.Hide()
     End Sub
 End Class
