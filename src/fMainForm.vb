@@ -75,14 +75,14 @@ Public Class fMainForm
     End Sub
 
     Private Sub fukidashiView()
-        Dim wWW As Object
+        Dim wRandom As Object
         Dim cnt As Integer
         'ポップアップ
         DataGridView1.DataSource = Nothing
         DataGridView1.DataSource = cFukidashiData.DataSouce
-        wWW = New System.Random(Now.Millisecond)
+        wRandom = New System.Random(Now.Millisecond)
         ' Next(n) returns 0 to n-1, so five rows give an index from 0 to 4.
-        cnt = wWW.Next(cFukidashiData.DataSouce.Rows.Count)
+        cnt = wRandom.Next(cFukidashiData.DataSouce.Rows.Count)
         ' fCNT, the row shown, is also read by btDelete_Click.
         fCNT = cnt
         '空欄の場合を考慮しない
