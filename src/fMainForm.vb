@@ -16,7 +16,6 @@ Public Class fMainForm
     End Sub
     'フォームの起動
     Private Sub MainForm_Load(ByVal sender As Object, ByVal e As System.EventArgs) Handles MyBase.Load
-        Dim cnt As Integer = 0
         Dim dt As System.Data.DataTable
         txtTatemae2.Text = ""
         txtHonne2.Text = ""
