@@ -108,7 +108,7 @@ Public Class fMainForm
             MsgBox("ふきだしちゃんのたてまえが入力されていません！", MsgBoxStyle.Critical, "入力してね！")
             Exit Sub
         End If
-        If Len(wHONE.Trim) < 1 Or Len(wHONE.Trim) < 1 Then
+        If Len(wHONE.Trim) < 1 Then
             MsgBox("ふきだしちゃんの本音が入力されていません！", MsgBoxStyle.Critical, "入力してね！")
             Exit Sub
         End If
